@@ -1,0 +1,5 @@
+Partial Class documentoCapitaniaPermisoMovimiento
+    Inherits MdlGeneralesEX.DefaultForm
+    Implements MdlGeneralesEX.MFB
+
+End Class
