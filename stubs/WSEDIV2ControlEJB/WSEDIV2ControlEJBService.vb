@@ -1,6 +1,6 @@
 ' Stand-in for the port's document control web service. It does the server's work in process:
 ' users, companies, control answers and arrival notices come from WSEDIV2ControlEJB.datos.xml beside
-' this assembly; documents live in an XML file named by the environment variable WSEDIV2_DOCUMENTOS,
+' the program; documents live in an XML file named by the environment variable WSEDIV2_DOCUMENTOS,
 ' else documentos.xml beside the program, so that what one run stores the next one finds.
 Imports System.IO
 Imports System.Linq
@@ -228,7 +228,7 @@ Public Class WSEDIV2ControlEJBService
     End Function
 
     Private Shared Function LeerDatos() As DatosServicio
-        Dim ruta = Path.Combine(Path.GetDirectoryName(GetType(DatosServicio).Assembly.Location), "WSEDIV2ControlEJB.datos.xml")
+        Dim ruta = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WSEDIV2ControlEJB.datos.xml")
         Using f = File.OpenRead(ruta)
             Return CType(New XmlSerializer(GetType(DatosServicio)).Deserialize(f), DatosServicio)
         End Using
