@@ -37,8 +37,10 @@ Partial Class BarraSuperior
         'tlbarBarra
         '
         Me.tlbarBarra.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tlbarBarra.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.tlbarBarra.CanOverflow = False
         Me.tlbarBarra.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.tlbarBarra.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tlbarBtnNuevo, Me.tlbarBtnGrabar, Me.tlbarBtnAprobar, Me.tlbarBtnRechazar, Me.tlbarBtnImpresion, Me.tlbarBtnAutoasignar, Me.tlbarBtnCopiarDocumento, Me.tlbarBtnDesHacer, Me.tlbarBtnIzq, Me.tlbarBtnDer, Me.tlbarBtnCerrar})
+        Me.tlbarBarra.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tlbarBtnNuevo, Me.tlbarBtnGrabar, Me.tlbarBtnAprobar, Me.tlbarBtnRechazar, Me.tlbarBtnImpresion, Me.tlbarBtnCerrar, Me.tlbarBtnAutoasignar, Me.tlbarBtnCopiarDocumento, Me.tlbarBtnDesHacer, Me.tlbarBtnIzq, Me.tlbarBtnDer})
         Me.tlbarBarra.Name = "tlbarBarra"
         '
         'BarraSuperior

@@ -143,7 +143,7 @@ Public Class WSEDIV2ControlEJBService
         Dim almacen = LeerAlmacen()
         Dim registro = Buscar(almacen, nid)
         If registro.Documento.estado_documento <> GUARDADO_NO_FIRMADO Then Throw New InvalidOperationException("Solo se firma un documento guardado sin firmar")
-        registro.firma = "Firmado digitalmente por " & NombreCompleto(firmante) & " el " & Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & vbNewLine & "SHA-256: " & digesto
+        registro.firma = "Firmado digitalmente por " & NombreCompleto(firmante) & " el " & Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & ", SHA-256: " & digesto
         registro.Documento.estado_documento = GUARDADO_FIRMADO
         registro.Documento.nidestado_documento = GUARDADO_FIRMADO
         GuardarAlmacen(almacen)
