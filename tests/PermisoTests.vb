@@ -166,6 +166,26 @@ Public Class PermisoTests
         Assert.StartsWith("Firmado digitalmente por Juan Perez Lopez", CStr(r.Parameter_expedienteFirma.CurrentValue))
     End Sub
 
+    <Fact>
+    Public Sub CampoNumerico_AlEntrarSeleccionaTodoElNumero()
+        Dim nid = PermisoGuardado()
+        Dim f = Abrir("agente", nid, enumEstadoDeDocumento.DOCUMENTO_GUARDADO_NO_FIRMADO)
+        ' A caret already placed, as after an earlier visit: the TextBox itself selects all only when none is.
+        f.txtTRB.Select(0, 0)
+        f.txtTRB.Focus()
+        Application.DoEvents()
+        Assert.Equal("12800", f.txtTRB.SelectedText)
+    End Sub
+
+    <Fact>
+    Public Sub ReporteEnCache_CreaUnCrMovimientoConLosCamposDelRpt()
+        Dim r = Assert.IsType(Of CrMovimiento)(New CachedCrMovimiento().CreateReport())
+        Assert.Equal({"Section1", "PageHeaderSection1", "ReportFooterSection2", "Section5"}, {r.Section1.Name, r.PageHeaderSection1.Name, r.ReportFooterSection2.Name, r.Section5.Name})
+        Assert.Equal({"bandera", "TRB", "capitan", "notas"}, {r.Parameter_bandera.Name, r.Parameter_TRB.Name, r.Parameter_capitan.Name, r.Parameter_notas.Name})
+        r.SetParameterValue("NOTAS", "SIN NOVEDAD")
+        Assert.Equal("SIN NOVEDAD", r.Parameter_notas.CurrentValue)
+    End Sub
+
     Public Class Padre
         Public Consultas As Integer
         Public Sub ejecutarConsulta()
