@@ -314,7 +314,7 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             ' printing use.
             gobjEJBDocumento.nid = gobjEJBDocumento.captpermisomovimiento(0).niddocumento
             txtFechaMovimiento.Value = gobjEJBDocumento.captpermisomovimiento(0).fechamovimiento
-            txtviaje.Text = gobjEJBDocumento.captpermisomovimiento(0).viaje.vid
+            txtviaje.Text = gobjEJBDocumento.captpermisomovimiento(0).viaje?.vid
             nombreBuque.Text = gobjEJBDocumento.captpermisomovimiento(0).nombre_Buque
             txtBandera.Value = gobjEJBDocumento.captpermisomovimiento(0).bandera
             txtconsignataria.Text = gobjEJBDocumento.captpermisomovimiento(0).naviera

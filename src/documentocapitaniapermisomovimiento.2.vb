@@ -539,7 +539,7 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
         DS_Auxiliar1.MUELLES.Clear()
         DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\muelles.xml")
         MUELLESBinding.ResetBindings(False)
-        MUELLESBinding.DataMember = "Puertos"
+        MUELLESBinding.DataMember = "Muelles"
 
 
     End Sub

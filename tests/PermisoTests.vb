@@ -120,6 +120,15 @@ Public Class PermisoTests
         Assert.Equal({12800.0, 7420.5, 8.25, 8.5, 148.3, 22.0}, {f.txtTRB.Value, f.txtTRN.Value, f.txtcalado_proa.Value, f.txtcalado_popa.Value, f.txtEslora.Value, f.txtManga.Value})
         Assert.Equal(9187540, f.txtIMO.Value)
         Assert.Equal(Date.Today.AddDays(3).AddHours(10), f.txtFechaMovimiento.Value)
+
+        ' A permit stored with no voyage reference still loads all its fields.
+        Dim p = Almacenado(nid).captpermisomovimiento(0)
+        p.viaje = Nothing
+        WS_WSEDIV2ControlEJB.CaptPermisoMovimientoDocumento(p, "U", New WSEDIV2ControlEJB.ClsValidaUsuario With {.nidempresa = PAR_ValidaUsuario.nidempresa, .nidusuario = PAR_ValidaUsuario.nidusuario},
+                                                         New WSEDIV2ControlEJB.ClsCifrado With {.PCifrado = Encriptado(PAR_ControlMensajes.CifradoDocumento, nid)})
+        f = Mostrar(Inicio.AbrirPermiso({"agente", CStr(nid)}))
+        Assert.Empty(Mensajes)
+        Assert.Equal({"", "ROBERTO SALAS", "MUELLE 6 FLUIDOS"}, {f.txtviaje.Text, f.txtCapitan.Text, f.txtMuelleDestino.Text})
     End Sub
 
     <Fact>
