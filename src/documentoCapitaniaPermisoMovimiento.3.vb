@@ -225,8 +225,6 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
 
             ' Writes into the permit already held at index 0, so a document must have been created
             ' or loaded first. If it is missing, the outer Catch returns False with no message.
-            ' Voyage and vessel references are not touched here, so they keep the values last
-            ' loaded.
             gobjEJBDocumento.captpermisomovimiento(0).niddocumento = gobjEJBDocumento.nid
             gobjEJBDocumento.captpermisomovimiento(0).bandera = txtBandera.Value
             gobjEJBDocumento.captpermisomovimiento(0).caladopopa = txtcalado_popa.Value
@@ -245,6 +243,12 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             gobjEJBDocumento.captpermisomovimiento(0).naviera = txtconsignataria.Text
             gobjEJBDocumento.captpermisomovimiento(0).muelle_origen = txtMuelleOrigen.Value
             gobjEJBDocumento.captpermisomovimiento(0).muelle_destino = txtMuelleDestino.Value
+            ' The vessel's nid is known only once an arrival notice has been chosen on this form, so
+            ' without one the voyage and vessel references keep the values last loaded.
+            If txtnidbuque.Text <> "" Then
+                gobjEJBDocumento.captpermisomovimiento(0).viaje = New WSEDIV2ControlEJB.ClsViajes With {.vid = txtviaje.Value}
+                gobjEJBDocumento.captpermisomovimiento(0).buque = New WSEDIV2ControlEJB.ClsBuques With {.nombre = nombreBuque.Text, .nid = txtnidbuque.Text}
+            End If
 
 
             Dim objValidacionUsuario As New WSEDIV2ControlEJB.ClsValidaUsuario

@@ -104,6 +104,21 @@ Public Class PermisoTests
         Dim p = Almacenado(1).captpermisomovimiento(0)
         Assert.Equal("ANA RIOS", p.capitan)
         Assert.Equal("TEC", p.muelle_destino)
+
+        ' Reopened, it keeps its vessel when saved, and takes the voyage and vessel of a notice chosen again.
+        f = Mostrar(Inicio.AbrirPermiso({"agente", "1"}))
+        Barra(f).tlbarBtnGrabar.PerformClick()
+        Assert.Equal("9187540", Almacenado(1).captpermisomovimiento(0).buque.nid)
+        ConDialogo(Sub() f.buscaPatente.PerformClick(),
+                   Sub(d)
+                       d.txtBuscar.Text = "V-2026-118"
+                       d.lstAvisos.Items(0).Selected = True
+                       d.OK_Button.PerformClick()
+                   End Sub)
+        Barra(f).tlbarBtnGrabar.PerformClick()
+        p = Almacenado(1).captpermisomovimiento(0)
+        Assert.Equal({"V-2026-118", "MSC ALTAMIRA", "9321483"}, {p.viaje.vid, p.buque.nombre, p.buque.nid})
+        Assert.Equal("V-2026-118", f.txtviaje.Text)
     End Sub
 
     <Fact>
