@@ -1,5 +1,0 @@
-Partial Class documentoCapitaniaPermisoMovimiento
-    Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.MFB
-
-End Class
