@@ -78,13 +78,13 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
 
     End Sub
 
-    Private Sub documentoAduanaMultTraspaleo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub documentoCapitaniaPermisoMovimiento_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This is a late-bound call, so any parent passed to Init must expose ejecutarConsulta, or
         ' closing the form raises a runtime error.
         If objParent IsNot Nothing Then objParent.ejecutarConsulta()
     End Sub
 
-    Private Sub documentoAduanaMultTraspaleo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub documentoCapitaniaPermisoMovimiento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If Init ran before the form was shown, this overrides the type Init received, fixing it
         ' to MOVIMIENTO_CAPITANIA.
         gTipoDocumento = mdlGenerales.enumTipoDocumento.MOVIMIENTO_CAPITANIA

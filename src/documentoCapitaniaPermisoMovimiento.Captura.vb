@@ -161,29 +161,29 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
         End Try
     End Sub
-    Private Sub buscaPatente_Click(sender As Object, e As EventArgs) Handles buscaPatente.Click
+    Private Sub buscaAvisoArribo_Click(sender As Object, e As EventArgs) Handles buscaAvisoArribo.Click
         Dim dg As New Dialog1
-        Dim alert As WSEDIV2ControlEJB.ClsAvisoArribo
+        Dim aviso As WSEDIV2ControlEJB.ClsAvisoArribo
         ' The dialog returns the chosen arrival notice, or Nothing, in which case the fields keep
         ' their current values.
-        alert = dg.ShowDialog()
-        If Not alert Is Nothing Then
-            Me.txtviaje.Text = alert.nidviaje
-            Me.txtnidbuque.Text = alert.nidbuque
-            Me.txtBandera.Text = alert.bandera
+        aviso = dg.ShowDialog()
+        If Not aviso Is Nothing Then
+            Me.txtviaje.Text = aviso.nidviaje
+            Me.txtnidbuque.Text = aviso.nidbuque
+            Me.txtBandera.Text = aviso.bandera
             ' The notice has a single draft, so bow and stern draft both start from it.
-            Me.txtcalado_proa.Value = alert.calado
-            Me.txtcalado_popa.Value = alert.calado
-            Me.txtTRB.Text = alert.trb
-            Me.txtTRN.Text = alert.trn
+            Me.txtcalado_proa.Value = aviso.calado
+            Me.txtcalado_popa.Value = aviso.calado
+            Me.txtTRB.Text = aviso.trb
+            Me.txtTRN.Text = aviso.trn
 
             ' The consignee is the logged-in user's company, not a value from the notice.
             Me.txtconsignataria.Text = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.NEmpresa
-            Me.nombreBuque.Text = alert.nombreBuque
-            Me.txtPuertoProcedencia.Value = alert.nidpuertoOrigen
-            Me.txtPuertoDestino.Value = alert.nidpuertoDestino
-            Me.txtManga.Value = alert.manga
-            Me.txtEslora.Value = alert.eslora
+            Me.nombreBuque.Text = aviso.nombreBuque
+            Me.txtPuertoProcedencia.Value = aviso.nidpuertoOrigen
+            Me.txtPuertoDestino.Value = aviso.nidpuertoDestino
+            Me.txtManga.Value = aviso.manga
+            Me.txtEslora.Value = aviso.eslora
 
         End If
         ' Runs even when no notice was chosen, locking whichever voyage fields already have text.
@@ -337,8 +337,8 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             txtMuelleDestino.Value = gobjEJBDocumento.captpermisomovimiento(0).muelle_destino
             txtDesc.Text = gobjEJBDocumento.captpermisomovimiento(0).desmovimiento
 
-        Catch gg As Exception
-            MsgBox(gg.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         ' Runs even after a failed load, so locking follows whatever text the controls hold.

@@ -209,14 +209,14 @@ Partial Class documentoCapitaniaPermisoMovimiento
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel
         Me.nombreBuque = New Infragistics.Win.UltraWinEditors.UltraTextEditor
         Me.UltraLabel9 = New Infragistics.Win.Misc.UltraLabel
-        Me.buscaPatente = New Infragistics.Win.Misc.UltraButton
+        Me.buscaAvisoArribo = New Infragistics.Win.Misc.UltraButton
         Me.txtDesc = New Infragistics.Win.UltraWinEditors.UltraTextEditor
         Me.UltraLabel5 = New Infragistics.Win.Misc.UltraLabel
         Me.txtTRB = New Infragistics.Win.UltraWinEditors.UltraNumericEditor
         Me.UltraLabel4 = New Infragistics.Win.Misc.UltraLabel
         Me.UltraLabel3 = New Infragistics.Win.Misc.UltraLabel
         Me.txtviaje = New Infragistics.Win.UltraWinEditors.UltraTextEditor
-        Me.lblFechadeFondeo = New Infragistics.Win.Misc.UltraLabel
+        Me.lblFechaMovimiento = New Infragistics.Win.Misc.UltraLabel
         Me.txtFechaMovimiento = New Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
         Me.UltraLabel14 = New Infragistics.Win.Misc.UltraLabel
         Me.UltraLabel15 = New Infragistics.Win.Misc.UltraLabel
@@ -408,14 +408,14 @@ Partial Class documentoCapitaniaPermisoMovimiento
         Me.grpDetalle.Controls.Add(Me.UltraLabel1)
         Me.grpDetalle.Controls.Add(Me.nombreBuque)
         Me.grpDetalle.Controls.Add(Me.UltraLabel9)
-        Me.grpDetalle.Controls.Add(Me.buscaPatente)
+        Me.grpDetalle.Controls.Add(Me.buscaAvisoArribo)
         Me.grpDetalle.Controls.Add(Me.txtDesc)
         Me.grpDetalle.Controls.Add(Me.UltraLabel5)
         Me.grpDetalle.Controls.Add(Me.txtTRB)
         Me.grpDetalle.Controls.Add(Me.UltraLabel4)
         Me.grpDetalle.Controls.Add(Me.UltraLabel3)
         Me.grpDetalle.Controls.Add(Me.txtviaje)
-        Me.grpDetalle.Controls.Add(Me.lblFechadeFondeo)
+        Me.grpDetalle.Controls.Add(Me.lblFechaMovimiento)
         Me.grpDetalle.Controls.Add(Me.txtFechaMovimiento)
         Me.grpDetalle.Controls.Add(Me.UltraLabel14)
         Me.grpDetalle.Controls.Add(Me.UltraLabel15)
@@ -1226,14 +1226,14 @@ Partial Class documentoCapitaniaPermisoMovimiento
         Me.UltraLabel9.TabIndex = 81
         Me.UltraLabel9.Text = "Bandera"
         '
-        'buscaPatente
+        'buscaAvisoArribo
         '
-        Me.buscaPatente.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.buscaPatente.Location = New System.Drawing.Point(479, 29)
-        Me.buscaPatente.Name = "buscaPatente"
-        Me.buscaPatente.Size = New System.Drawing.Size(20, 20)
-        Me.buscaPatente.TabIndex = 2
-        Me.buscaPatente.Text = "?"
+        Me.buscaAvisoArribo.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.buscaAvisoArribo.Location = New System.Drawing.Point(479, 29)
+        Me.buscaAvisoArribo.Name = "buscaAvisoArribo"
+        Me.buscaAvisoArribo.Size = New System.Drawing.Size(20, 20)
+        Me.buscaAvisoArribo.TabIndex = 2
+        Me.buscaAvisoArribo.Text = "?"
         '
         'txtDesc
         '
@@ -1320,17 +1320,17 @@ Partial Class documentoCapitaniaPermisoMovimiento
         Me.txtviaje.TabIndex = 1
         Me.txtviaje.UseOsThemes = Infragistics.Win.DefaultableBoolean.[True]
         '
-        'lblFechadeFondeo
+        'lblFechaMovimiento
         '
         Appearance102.BackColor = System.Drawing.Color.Transparent
         Appearance102.BackColorAlpha = Infragistics.Win.Alpha.Transparent
-        Me.lblFechadeFondeo.Appearance = Appearance102
-        Me.lblFechadeFondeo.AutoSize = True
-        Me.lblFechadeFondeo.Location = New System.Drawing.Point(13, 28)
-        Me.lblFechadeFondeo.Name = "lblFechadeFondeo"
-        Me.lblFechadeFondeo.Size = New System.Drawing.Size(97, 14)
-        Me.lblFechadeFondeo.TabIndex = 28
-        Me.lblFechadeFondeo.Text = "Fecha Movimiento"
+        Me.lblFechaMovimiento.Appearance = Appearance102
+        Me.lblFechaMovimiento.AutoSize = True
+        Me.lblFechaMovimiento.Location = New System.Drawing.Point(13, 28)
+        Me.lblFechaMovimiento.Name = "lblFechaMovimiento"
+        Me.lblFechaMovimiento.Size = New System.Drawing.Size(97, 14)
+        Me.lblFechaMovimiento.TabIndex = 28
+        Me.lblFechaMovimiento.Text = "Fecha Movimiento"
         '
         'txtFechaMovimiento
         '

@@ -23,9 +23,9 @@ Partial Class documentoCapitaniaPermisoMovimiento
     Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents txtviaje As Infragistics.Win.UltraWinEditors.UltraTextEditor
-    Friend WithEvents lblFechadeFondeo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblFechaMovimiento As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents txtFechaMovimiento As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
-    Friend WithEvents buscaPatente As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents buscaAvisoArribo As Infragistics.Win.Misc.UltraButton
     Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents txtTRN As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel11 As Infragistics.Win.Misc.UltraLabel

@@ -31,7 +31,7 @@ Public Class PermisoTests
     <Fact>
     Public Sub AvisoDeArribo_LlenaYBloqueaLosDatosDelViaje()
         Dim f = NuevoPermiso("agente")
-        ConDialogo(Sub() f.buscaPatente.PerformClick(),
+        ConDialogo(Sub() f.buscaAvisoArribo.PerformClick(),
                    Sub(d)
                        d.txtBuscar.Text = "golfo"
                        Assert.Equal(1, d.lstAvisos.Items.Count)
@@ -56,7 +56,7 @@ Public Class PermisoTests
     <Fact>
     Public Sub AvisoDeArribo_CancelarDejaLaForma()
         Dim f = NuevoPermiso("agente")
-        ConDialogo(Sub() f.buscaPatente.PerformClick(), Sub(d) d.Cancel_Button.PerformClick())
+        ConDialogo(Sub() f.buscaAvisoArribo.PerformClick(), Sub(d) d.Cancel_Button.PerformClick())
         Assert.Equal("", f.txtviaje.Text)
         Assert.Equal("", f.nombreBuque.Text)
         Assert.Null(f.txtBandera.Value)
@@ -109,7 +109,7 @@ Public Class PermisoTests
         f = Mostrar(Inicio.AbrirPermiso({"agente", "1"}))
         Barra(f).tlbarBtnGrabar.PerformClick()
         Assert.Equal("9187540", Almacenado(1).captpermisomovimiento(0).buque.nid)
-        ConDialogo(Sub() f.buscaPatente.PerformClick(),
+        ConDialogo(Sub() f.buscaAvisoArribo.PerformClick(),
                    Sub(d)
                        d.txtBuscar.Text = "V-2026-118"
                        d.lstAvisos.Items(0).Selected = True
