@@ -143,7 +143,7 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' </summary>
     Protected Shadows Sub habilitarDeshabilitarCaptura()
         'Captura de Encabezado
-        If CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.CREACION_DE_DOCUMENTO) Or CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_GUARDADO_NO_FIRMADO) Then
+        If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.CREACION_DE_DOCUMENTO Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_GUARDADO_NO_FIRMADO Then
             If tieneElRolUsuario(Me.pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
                 If gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa Then
                     habilitaDeshabilitaControles(Me, True)
@@ -161,14 +161,14 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             Else
                 habilitaDeshabilitaControles(Me, False)
             End If
-        ElseIf CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_APROBADO) _
-         Or CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_REASIGNADO) _
-         Or CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_RECHAZADO) _
-         Or CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_TERMINADO) Or CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_GUARDADO_FIRMADO) _
-         Or CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_INVALIDADO) Then
+        ElseIf gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_APROBADO _
+         Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_REASIGNADO _
+         Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_RECHAZADO _
+         Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_TERMINADO Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_GUARDADO_FIRMADO _
+         Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_INVALIDADO Then
 
             ' After a rejection, printing is offered only when nidempresa equals the string "10".
-            If CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_RECHAZADO) And (PAR_ValidaUsuario.nidempresa.Equals("10")) Then
+            If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_RECHAZADO And (PAR_ValidaUsuario.nidempresa.Equals("10")) Then
                 BarraSuperior1.tlbarBtnImpresion.Enabled = True
 
             End If
@@ -177,7 +177,7 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             txtDesc.Enabled = True
             txtDesc.ReadOnly = True
 
-        ElseIf CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_ELABORADO) Then
+        ElseIf gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_ELABORADO Then
             If tieneElRolUsuario(Me.pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
                 'Captura de Encabezado
                 If gTipoDocumento = mdlGenerales.enumTipoDocumento.DELEGACION_AGENCIA_ADUANAL Or gTipoDocumento = mdlGenerales.enumTipoDocumento.PERMISO_PREVIO _
@@ -245,9 +245,9 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             If validaAutoAsignacion(False) = True Then
 
                 If actualizacionDeDocumento() = True Then
-                    If CBool(firmarDocumentoDigitalmente()) = True Then
+                    If firmarDocumentoDigitalmente() = True Then
                         If ControlDeFlujos(PAR_ValidaUsuario.nidempresa, PAR_ValidaUsuario.nidusuario) = True Then
-                            gobjEJBDocumento.nidestado_documento = CInt(mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_APROBADO)
+                            gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_APROBADO
                             txtEstado.Text = "Aprobado"
                             gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_APROBADO
                             habilitaDeshabilitaControles(Me, False)
@@ -291,7 +291,7 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
                     gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.NULO
                     MsgBox("Problemas al Crear el Documento, Verifique el Numero de Viaje")
                 End If
-            ElseIf CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_GUARDADO_NO_FIRMADO) Or CBool(gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.ACTUALIZACION_DE_DOCUMENTO) Then
+            ElseIf gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_GUARDADO_NO_FIRMADO Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.ACTUALIZACION_DE_DOCUMENTO Then
                 If actualizacionDeDocumento() = True Then
                     gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_GUARDADO_NO_FIRMADO
                     gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_GUARDADO_NO_FIRMADO
