@@ -206,7 +206,6 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' </summary>
     Public Sub Nuevo()
         gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
-        Dim blnResultadoPermisoDeCreacion As Boolean = True
 
         If validaPermisoDeCreacion(mdlGenerales.enumTipoDocumento.MOVIMIENTO_CAPITANIA) = True Then
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
@@ -222,10 +221,8 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             BarraSuperior1.tlbarBtnDer.Visible = False
             habilitarDeshabilitarCaptura()
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-            blnResultadoPermisoDeCreacion = True
         Else
             MsgBox("El Documento no debe ser creado por miembros de API")
-            blnResultadoPermisoDeCreacion = False
         End If
 
         EnlazarControles()
@@ -237,8 +234,6 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' step succeeds. The first failure stops the chain with its own message.
     ''' </summary>
     Public Sub Aprobar()
-
-        Dim strMensaje As String = ""
 
         Me.Cursor = Cursors.WaitCursor
         If validaDatos() = True Then
@@ -264,7 +259,7 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
                 MsgBox("El documento esta siendo operado por otro usuario")
             End If
         Else
-            MsgBox("El documento debe estar completo en su información, debe llenar todos los campos" & strMensaje)
+            MsgBox("El documento debe estar completo en su información, debe llenar todos los campos")
         End If
         Me.Cursor = Cursors.Default
         ' Buttons and capture are refreshed whether approval succeeded or not.
@@ -278,7 +273,6 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' saving again attempts another create.
     ''' </summary>
     Private Sub Guardar()
-        Dim strMensaje = ""
         Me.Cursor = Cursors.WaitCursor
         If validaDatos() = True Then
             If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.CREACION_DE_DOCUMENTO Then
@@ -303,7 +297,7 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
             obtenerDocumento(gobjEJBDocumento.nid)
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
         Else
-            MsgBox("Debe llenar todos los campos " & strMensaje)
+            MsgBox("Debe llenar todos los campos ")
         End If
         Me.Cursor = Cursors.Default
     End Sub

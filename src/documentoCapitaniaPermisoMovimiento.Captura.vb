@@ -22,9 +22,6 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' </summary>
     Private Function CrearDocumento() As Boolean
         Dim pblnRes As Boolean = False
-        Dim strResultado As String = ""
-        Dim i As Integer = 0
-        Dim filasAfectadas As Integer = 0
         Try
             gobjEJBDocumento.tipodocumento = gTipoDocumento
             gobjEJBDocumento.nidempresa = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidempresa
@@ -72,21 +69,15 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
                 gobjEJBDocumento.captpermisomovimiento(0).buque = buque
 
                 Dim objCifrado1 As New WSEDIV2ControlEJB.ClsCifrado
-                Dim textoACifrar As String = ""
-                Dim objValidacionUsuario As New WSEDIV2ControlEJB.ClsValidaUsuario
-                objValidacionUsuario.nidusuario = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidusuario
-                objValidacionUsuario.nidempresa = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidempresa
-                textoACifrar = gobjEJBDocumento.nid.ToString
-                objCifrado1.PCifrado = Encriptado(MdlGeneralesEX.Mod_valmelix.PAR_ControlMensajes.CifradoDocumento, textoACifrar)
-                ' The shared credential object, not the local one above, is what the service call
-                ' receives, so it must hold the current user before the call.
+                objCifrado1.PCifrado = Encriptado(MdlGeneralesEX.Mod_valmelix.PAR_ControlMensajes.CifradoDocumento, gobjEJBDocumento.nid)
+                ' The service call receives the shared credential object, so it must hold the current
+                ' user before the call.
                 MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario.nidempresa = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidempresa
                 MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario.nidusuario = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidusuario
 
-                Dim resp As String
                 ' "I" asks the service to insert; actualizacionDeDocumento sends "U" to the same
                 ' call.
-                resp = MdlGeneralesEX.Mod_valmelix.WS_WSEDIV2ControlEJB.CaptPermisoMovimientoDocumento(gobjEJBDocumento.captpermisomovimiento(0), "I", MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario, objCifrado1)
+                MdlGeneralesEX.Mod_valmelix.WS_WSEDIV2ControlEJB.CaptPermisoMovimientoDocumento(gobjEJBDocumento.captpermisomovimiento(0), "I", MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario, objCifrado1)
                 pblnRes = True
             Else
                 gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.ACTUALIZADO
@@ -107,9 +98,6 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' </summary>
     Public Sub imprimirDocumento()
         Try
-            Dim statusImpremir As Boolean = False
-            Dim objStream As Byte() = Nothing
-
             Dim objFrmImp As New FormaDeImpresion
             Dim objRepMov As New CrMovimiento
             PAR_DIRECTORIOROOT = Application.StartupPath
@@ -219,8 +207,6 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' </summary>
     Private Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.MFB.actualizacionDeDocumento
         Dim pblnRes As Boolean = False
-        Dim strResultado As String = ""
-        Dim strMensaje As String = ""
         Try
 
             ' Writes into the permit already held at index 0, so a document must have been created
@@ -253,15 +239,13 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
 
             Dim objValidacionUsuario As New WSEDIV2ControlEJB.ClsValidaUsuario
             Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado
-            Dim textoACifrar As String = ""
             Try
                 objValidacionUsuario.nidempresa = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidempresa
                 objValidacionUsuario.nidusuario = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidusuario
                 If Not objValidacionUsuario Is Nothing Then
 
                     Try
-                        textoACifrar = gobjEJBDocumento.nid
-                        objCifrado.PCifrado = Encriptado(MdlGeneralesEX.Mod_valmelix.PAR_ControlMensajes.CifradoDocumento, textoACifrar)
+                        objCifrado.PCifrado = Encriptado(MdlGeneralesEX.Mod_valmelix.PAR_ControlMensajes.CifradoDocumento, gobjEJBDocumento.nid)
                         MdlGeneralesEX.Mod_valmelix.WS_WSEDIV2ControlEJB.CaptPermisoMovimientoDocumento(gobjEJBDocumento.captpermisomovimiento(0), "U", MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario, objCifrado)
                         pblnRes = True
                     Catch ex As Exception
@@ -292,21 +276,17 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' Loads document nid from the service and shows its header and permit in the controls.
     ''' </summary>
     Public Sub obtenerDocumento(ByVal nid As Integer)
-        Dim objValidacionUsuario As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado
         Try
             EnlazarControles()
             ' The id is encrypted with the CifradoDocumentoPlaneacion key, not the
             ' CifradoDocumento key used when saving.
             objCifrado.PCifrado = Encriptado(MdlGeneralesEX.Mod_valmelix.PAR_ControlMensajes.CifradoDocumentoPlaneacion, nid)
-            Dim adm As New WSEDIV2ControlEJB.AduanaMultipleDocumento
             MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario.nidempresa = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidempresa
             MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario.nidusuario = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidusuario
             ' Replaces the whole cached document, including the permit array, with the server
             ' copy.
             gobjEJBDocumento = MdlGeneralesEX.Mod_valmelix.WS_WSEDIV2ControlEJB.DocumentoConsulta(nid, MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario, objCifrado)
-            Dim valorEnumerado As mdlGenerales.enumEstadoDeDocumento
-            valorEnumerado = gobjEJBDocumento.estado_documento
             Me.txtCodigo.Text = gobjEJBDocumento.codigo_de_documento
             Me.txtEstado.Text = gobjEJBDocumento.descripcion_estado_documento
             Me.dtpFechaDeCreacion.Value = gobjEJBDocumento.fechacreacion
