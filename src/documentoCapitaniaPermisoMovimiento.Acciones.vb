@@ -14,7 +14,7 @@ Partial Public Class documentoCapitaniaPermisoMovimiento
     ''' requested initial action. A signed document is not fetched at all. When pObjDocumento is 0
     ''' the document is fetched and its header is shown; any other value is only fetched.
     ''' </summary>
-    Public Overloads Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal pTipoRolDocumento As mdlGenerales.enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento = 0)
+    Public Overloads Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal pTipoRolDocumento As mdlGenerales.enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento = mdlGenerales.enumAccionesDeDocumento.NINGUNO)
         'CONTROL DE MENSAJES ALGUNAS CONDICIONES DEPENDEN DE ESTAS RESPUESTAS
         PAR_ControlMensajes = New clControlMensajes()
         ' The answers must be loaded before any role check, because tieneElRolUsuario results are
