@@ -3,7 +3,7 @@ Option Compare Text
 Imports Infragistics.Win.UltraWinGrid
 Imports System.Data.Sql
 Imports System.Data.SqlClient
-Imports MdlGenerales
+Imports MdlGeneralesEX.mdlGenerales
 Imports Infragistics.Win.UltraWinEditors
 
 Partial Public Class documentoCapitaniaPermisoMovimiento
