@@ -1,6 +1,6 @@
 Imports CapitaniaPermisoMovimiento
 
-''' <summary>One test per job of the permit form.</summary>
+''' <summary>What a user does with the permit form, one test each.</summary>
 Public Class PermisoTests
     Inherits Banco
 

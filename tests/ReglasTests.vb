@@ -1,6 +1,6 @@
 Imports CapitaniaPermisoMovimiento
 
-''' <summary>The rules the jobs rest on: toolbar by state and role, capture by owner, validation, approval chain.</summary>
+''' <summary>The rules behind the form's actions: toolbar by state and role, capture by owner, validation, approval chain.</summary>
 Public Class ReglasTests
     Inherits Banco
 
